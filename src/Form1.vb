@@ -464,7 +464,11 @@ Public Class Form1
                 DUMMY = Timecom
             Loop
 
-            returndata = comport.ReadExisting
+            Try
+                returndata = comport.ReadExisting
+            Catch usrerr As TimeoutException
+                returndata = ""
+            End Try
             If returndata = "A0100000000000Q" Then
                 Label17.Text = "SIMBOX 3 On Line."
                 SIMBOXON = "ON"
@@ -634,7 +638,11 @@ Public Class Form1
                     DUMMY = Timecom
                 Loop
 
-                returndata = comport.ReadExisting
+                Try
+                    returndata = comport.ReadExisting
+                Catch usrerr As TimeoutException
+                    returndata = ""
+                End Try
                 If returndata = "A0100000000000Q" Then
                     Label17.Text = "SIMBOX 3 On Line."
                     SIMBOXON = "ON"
