@@ -51,12 +51,19 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub SavedPortThatFailsIsFoundAgainByTheScan()
-        Dim form As Form1 = OpenForm(port:="/dev/ttyNONE")
-        Assert.Equal("SIMBOX 3 On Line.", form.Label17.Text)
-        Assert.Contains("/dev/ttyUSB0", form.ListBox1.Items.Cast(Of String)())
-        form.Close()
-        Assert.Equal("/dev/ttyUSB0", GetSetting("Simbox", "Myini", "COMPORT"))
+    Public Sub SavedPortThatStaysSilentMakesTheScanFindTheBox()
+        Dim silent As Process = Process.Start("socat", "pty,link=/dev/ttyUSB1,raw,echo=0 EXEC:""mono " &
+            IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Simbox.exe") & " " & IO.Path.GetTempFileName() & " --silent""")
+        Try
+            WaitFor(Function() IO.File.Exists("/dev/ttyUSB1"))
+            Dim form As Form1 = OpenForm(port:="/dev/ttyUSB1")
+            Assert.Equal("SIMBOX 3 On Line.", form.Label17.Text)
+            Assert.Contains("/dev/ttyUSB0", form.ListBox1.Items.Cast(Of String)())
+            form.Close()
+            Assert.Equal("/dev/ttyUSB0", GetSetting("Simbox", "Myini", "COMPORT"))
+        Finally
+            Process.Start("kill", silent.Id.ToString()).WaitForExit()
+        End Try
     End Sub
 
     <Fact>
