@@ -88,11 +88,11 @@ Public Module FormHelpers
     ''' saved settings at all.
     ''' </summary>
     Public Function OpenForm(Optional ByVal port As String = "/dev/ttyUSB0", Optional ByVal clean As Boolean = True) As Form1
-        If clean AndAlso GetAllSettings("Simbox", "Myini") IsNot Nothing Then DeleteSetting("Simbox")
-        SaveSetting("Simbox", "Myini", "COMPORT", port)
         For Each left As Form In Application.OpenForms.Cast(Of Form).ToList()
             left.Close()
         Next
+        If clean AndAlso GetAllSettings("Simbox", "Myini") IsNot Nothing Then DeleteSetting("Simbox")
+        SaveSetting("Simbox", "Myini", "COMPORT", port)
         Dim form As New Form1
         form.Show()
         Application.DoEvents()
