@@ -320,6 +320,7 @@ Public Class Form1
         LIGHTSSET = ChrW(LIGHTS)
 
         Label1.Text = RPM
+        Label3.Text = MAXRPM
         Label4.Text = GEAR
         ' The gear is sent one higher than the sim value, so reverse (-1) goes out as "0", neutral
         ' as "1" and first gear as "2".
@@ -386,8 +387,8 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim DUMMY As String
         COMSELE = GetSetting("Simbox", "Myini", "COMPORT", "COM1")
-        Scaleadju = GetSetting("Simbox", "Myini", "SCALE", "100")
-        SpeScaleadju = GetSetting("Simbox", "Myini", "SCALE2", "100")
+        Scaleadju = Val(GetSetting("Simbox", "Myini", "SCALE", "100"))
+        SpeScaleadju = Val(GetSetting("Simbox", "Myini", "SCALE2", "100"))
         RPMSAVE = GetSetting("Simbox", "Myini", "MAXRPM", "")
         CheckBox1.CheckState = GetSetting("Simbox", "Myini", "SPLSHLED", "1")
         CheckBox2.CheckState = GetSetting("Simbox", "Myini", "SPLPILED", "0")

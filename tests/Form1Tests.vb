@@ -20,7 +20,9 @@ Public Class Form1Tests
         SaveSetting("Simbox", "Myini", "MAXRPM2", "7000")
         SaveSetting("Simbox", "Myini", "button2", "True")
         SaveSetting("Simbox", "Myini", "IGNRED", "1")
+        SaveSetting("Simbox", "Myini", "SCALE", "")
         form = OpenForm(clean:=False)
+        Assert.Equal("0", form.TextBox1.Text)
         Assert.Equal("9000", form.TextBox4.Text)
         Assert.Equal("7000", form.TextBox5.Text)
         Assert.True(form.RadioButton2.Checked)
@@ -72,8 +74,8 @@ Public Class Form1Tests
         Dim form As Form1 = OpenForm()
         WaitFor(Function() form.Label15.Text = frame AndAlso form.Label31.Text = "Connected to Simadapter")
         Assert.Equal("Stand-in Sim", form.Label32.Text)
-        Assert.Equal({"7250", "3", "-", "OFF", " ON", "180", "47.50"},
-                     {form.Label1.Text, form.Label4.Text, form.Label5.Text, form.Label11.Text,
+        Assert.Equal({"7250", "18000", "3", "-", "OFF", " ON", "180", "47.50"},
+                     {form.Label1.Text, form.Label3.Text, form.Label4.Text, form.Label5.Text, form.Label11.Text,
                       form.Label37.Text, form.Label13.Text, form.Label19.Text})
         form.Close()
         WaitFor(Function() IO.File.ReadAllLines(Environment.GetEnvironmentVariable("SIMBOX_LOG")).Contains(frame))
