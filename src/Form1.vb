@@ -372,8 +372,15 @@ Public Class Form1
         If SIMBOXON = "ON" Then
             If comport.IsOpen Then
                 ' Frame layout: "A", the lamp character, the gear digits, 3 RPM digits, 3 speed
-                ' digits, then "00000Q". Label15 shows the frame even when the port is closed.
-                comport.Write("A" + LIGHTSSET + GEARSET + rpmGauge + SpeGauge + "00000Q")
+                ' digits, then "00000Q". Label15 shows the frame even when the port is closed, as
+                ' it is once the box has gone away.
+                Try
+                    comport.Write("A" + LIGHTSSET + GEARSET + rpmGauge + SpeGauge + "00000Q")
+                Catch usrerr As TimeoutException
+                    comport.Close()
+                Catch usrerr As IO.IOException
+                    comport.Close()
+                End Try
             End If
             Label15.Text = "A" + LIGHTSSET + GEARSET + rpmGauge + SpeGauge + "00000Q"
         End If

@@ -54,10 +54,8 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SavedPortThatStaysSilentMakesTheScanFindTheBox()
-        Dim silent As Process = Process.Start("socat", "pty,link=/dev/ttyUSB1,raw,echo=0 EXEC:""mono " &
-            IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Simbox.exe") & " " & IO.Path.GetTempFileName() & " --silent""")
+        Dim silent As Process = StartBox("/dev/ttyUSB1", silent:=True)
         Try
-            WaitFor(Function() IO.File.Exists("/dev/ttyUSB1"))
             Dim form As Form1 = OpenForm(port:="/dev/ttyUSB1")
             Assert.Equal("SIMBOX 3 On Line.", form.Label17.Text)
             Assert.Contains("/dev/ttyUSB0", form.ListBox1.Items.Cast(Of String)())
@@ -79,6 +77,15 @@ Public Class Form1Tests
                       form.Label37.Text, form.Label13.Text, form.Label19.Text})
         form.Close()
         WaitFor(Function() IO.File.ReadAllLines(Environment.GetEnvironmentVariable("SIMBOX_LOG")).Contains(frame))
+
+        ' A box that goes away while the form runs: the form goes on making each new frame.
+        Dim box As Process = StartBox("/dev/ttyUSB1")
+        form = OpenForm(port:="/dev/ttyUSB1")
+        Assert.Equal(0, form.ListBox1.Items.Count)
+        Process.Start("kill", box.Id.ToString()).WaitForExit()
+        form.TextBox1.Text = "50"
+        WaitFor(Function() form.Label15.Text = "A@401806000000Q")
+        form.Close()
     End Sub
 
 End Class
@@ -99,6 +106,15 @@ Public Module FormHelpers
         form.Show()
         Application.DoEvents()
         Return form
+    End Function
+
+    ''' <summary>Links one more box stand-in at the given port; a silent one never answers.</summary>
+    Public Function StartBox(ByVal link As String, Optional ByVal silent As Boolean = False) As Process
+        Dim box As Process = Process.Start("socat", "pty,link=" & link & ",raw,echo=0 EXEC:""mono " &
+            IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Simbox.exe") & " " & IO.Path.GetTempFileName() &
+            If(silent, " --silent", "") & """")
+        WaitFor(Function() IO.File.Exists(link))
+        Return box
     End Function
 
     ''' <summary>Lets the form run its timer and packets until the condition holds, 10 s at most.</summary>

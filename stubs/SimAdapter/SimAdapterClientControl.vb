@@ -26,7 +26,7 @@ Public Class SimAdapterClientControl
     ''' <summary>True once the server has answered, while it has been heard from in the last 2 s.</summary>
     Public ReadOnly Property Connected As Boolean
         Get
-            Return answered AndAlso (DateTime.Now - lastHeard).TotalSeconds < 2
+            Return answered AndAlso (DateTime.UtcNow - lastHeard).TotalSeconds < 2
         End Get
     End Property
 
@@ -64,7 +64,7 @@ Public Class SimAdapterClientControl
         Try
             Do
                 Dim text As String = Encoding.ASCII.GetString(CType(client, UdpClient).Receive(remote))
-                lastHeard = DateTime.Now
+                lastHeard = DateTime.UtcNow
                 If text.StartsWith("SIM ") Then
                     SimAdapterInfo.CurrentSimName = text.Substring(4)
                     answered = True
