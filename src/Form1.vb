@@ -100,7 +100,7 @@ Public Class Form1
         SpeScaleadju = Val(TextBox2.Text)
         Label19.Text = String.Format("{0:N2}", FUEL)
 
-        nyttvarav = Val(Lapstatu)
+        nyttvarav = Lapstatu
 
         ' A rise in fuel resets the lap statistics and takes the new level as the baseline. This
         ' check runs before the lap checks, so a refuel is never counted as a lap's usage.
@@ -147,7 +147,7 @@ Public Class Form1
                 If count2 > 0 Then
                     literavg = literavg + (literleftold - FUEL)
                     Label28.Text = String.Format("{0:N2}", literavg / count2)
-                    Label30.Text = Val(count2)
+                    Label30.Text = count2
                 End If
                 count2 = count2 + 1
                 literleftold = FUEL
@@ -324,11 +324,11 @@ Public Class Form1
         Label4.Text = GEAR
         ' The gear is sent one higher than the sim value, so reverse (-1) goes out as "0", neutral
         ' as "1" and first gear as "2".
-        GEARSET = Val(GEAR + 1)
-        If GEAR = "0" Then
+        GEARSET = GEAR + 1
+        If GEAR = 0 Then
             Label4.Text = "-"
         End If
-        If GEAR = "-1" Then
+        If GEAR = -1 Then
             Label4.Text = "R"
         End If
 
@@ -350,7 +350,7 @@ Public Class Form1
         ' 72.5, which becomes 72. At 100 % and factor 1 this is sent as "072".
         rpmGaugeCal = RPM / 100
         rpmGaugeCal = (rpmGaugeCal * Scaleadju / 100) / fact
-        rpmGauge = Val(rpmGaugeCal)
+        rpmGauge = rpmGaugeCal
 
         ' Padding and then taking the right three characters always yields three digits. A value
         ' above 999 loses its leading digits.
@@ -360,12 +360,12 @@ Public Class Form1
 
         '3,6 Km/h = 1 m/s  
         SPEEDKmh = Speed * 60 * 60 / 1000
-        Label13.Text = Val(SPEEDKmh)
+        Label13.Text = SPEEDKmh
         SpeGaugeCal = SPEEDKmh
         ' For example, 50 m/s is 180 km/h. At 100 % that is 180 / 3 = 60, which is sent as "060".
         SpeGaugeCal = SpeGaugeCal * SpeScaleadju / 100
         SpeGaugeCal = SpeGaugeCal / 3
-        SpeGauge = Val(SpeGaugeCal)
+        SpeGauge = SpeGaugeCal
         SpeGauge = "000" + SpeGauge
         SpeGauge = Microsoft.VisualBasic.Right(SpeGauge, 3)
 
