@@ -2,7 +2,6 @@ Imports System.IO.Ports
 Public Class Form1
 
     Dim comerror As Boolean
-    Dim Concheck As Boolean
     Dim Simtype As String
     Dim SIMBOX As String
     Dim SIMBOXON As String
@@ -19,7 +18,6 @@ Public Class Form1
     Dim DUMMY As String
 
     Dim Timecom As Integer
-    Dim RPMSAVE As String
     Dim LIGHTS As Integer
     Dim LIGHTSSET As String
     Dim GEARSET As String
@@ -28,7 +26,6 @@ Public Class Form1
     Dim SpeScaleadju As Integer
     Dim SperpmGauge As String
     Dim SpeGauge As String
-    Dim Maxrpmset As String
     Dim rpmGaugeCal As Integer
     Dim Scaleadju As Integer
     Dim rpmGauge As String
@@ -182,8 +179,7 @@ Public Class Form1
                 End If
             End If
         Else
-            Maxrpmset = Val(TextBox3.Text)
-            If RPM > (Maxrpmset) Then
+            If RPM > Val(TextBox3.Text) Then
                 If CheckBox9.CheckState = CheckState.Checked Then
                     Redlight = True
                 End If
@@ -396,10 +392,9 @@ Public Class Form1
         COMSELE = GetSetting("Simbox", "Myini", "COMPORT", "COM1")
         Scaleadju = Val(GetSetting("Simbox", "Myini", "SCALE", "100"))
         SpeScaleadju = Val(GetSetting("Simbox", "Myini", "SCALE2", "100"))
-        RPMSAVE = GetSetting("Simbox", "Myini", "MAXRPM", "")
         CheckBox1.CheckState = GetSetting("Simbox", "Myini", "SPLSHLED", "1")
         CheckBox2.CheckState = GetSetting("Simbox", "Myini", "SPLPILED", "0")
-        TextBox3.Text = RPMSAVE
+        TextBox3.Text = GetSetting("Simbox", "Myini", "MAXRPM", "")
         TextBox4.Text = GetSetting("Simbox", "Myini", "RPMSCALE", "11000")
         TextBox5.Text = GetSetting("Simbox", "Myini", "MAXRPM2", "")
         TextBox1.Text = Scaleadju
@@ -569,12 +564,11 @@ Public Class Form1
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Concheck = SimAdapterClientControl1.Connected
         Label32.Text = SimAdapterClientControl1.SimAdapterInfo.CurrentSimName
 
 
 
-        If Concheck Then
+        If SimAdapterClientControl1.Connected Then
             Label31.Text = "Connected to Simadapter"
         Else
             Label31.Text = "Not Connected to Simadapter"
