@@ -245,14 +245,14 @@ Public Class Form1
         Else
             Label5.Text = "-"
 
-            End If
-            ' While the limiter is on, spelim toggles every 4 packets, so the lamps blink. When
-            ' the limiter is off, Count is set to 3, so the first packet with it on toggles at
-            ' once.
-            If SpeedLimiter = -1 Then
-                Label11.Text = " ON"
+        End If
+        ' While the limiter is on, spelim toggles every 4 packets, so the lamps blink. When
+        ' the limiter is off, Count is set to 3, so the first packet with it on toggles at
+        ' once.
+        If SpeedLimiter = -1 Then
+            Label11.Text = " ON"
 
-                Count = Count + 1
+            Count = Count + 1
             If Count > 3 Then
                 Count = 0
                 If spelim = 0 Then
