@@ -81,8 +81,8 @@ Public Class Form1Tests
         ' A box that goes away while the form runs: the form goes on making each new frame.
         Dim box As Process = StartBox("/dev/ttyUSB1")
         form = OpenForm(port:="/dev/ttyUSB1")
-        Assert.Equal(0, form.ListBox1.Items.Count)
         Process.Start("kill", box.Id.ToString()).WaitForExit()
+        Assert.Equal(0, form.ListBox1.Items.Count)
         form.TextBox1.Text = "50"
         WaitFor(Function() form.Label15.Text = "A@401806000000Q")
         form.Close()
